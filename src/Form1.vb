@@ -132,8 +132,8 @@ l0:
         cod.Text = ""
         Dim I As Integer
         For I = 1 To Len(sted)
-            ' True only for even positions, so "hello" becomes "hElLo".
-            If (I / 2) = I \ 2 Then
+            ' True only for odd positions, so "hello" becomes "HeLlO".
+            If (I / 2) <> I \ 2 Then
                 stin = stin + UCase(Mid(sted, I, 1))
             Else
                 stin = stin + Mid(sted, I, 1)
@@ -154,8 +154,8 @@ l0:
     End Sub
     ''' <summary>
     ''' Two passes. The first capitalises each character that follows a separator, and the second
-    ''' capitalises each character that comes before one. For example, "abcd efgh" becomes "AbcD
-    ''' Efgh".
+    ''' capitalises each character that comes before one or ends the text. For example, "abcd efgh"
+    ''' becomes "AbcD EfgH".
     ''' </summary>
     Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
         Dim sted As String = txt.Text.ToLower
@@ -173,7 +173,7 @@ l0:
 
         Dim stht As String = ""
         Dim k As Integer = 1
-        While k <= sted.Length - 1
+        While k <= sted.Length
             If IsSep(Mid(sted, k + 1, 1)) Then
                 stht = stht + UCase(Mid(stin, k, 1))
             Else
@@ -181,8 +181,6 @@ l0:
             End If
             k = k + 1
         End While
-        ' The second loop stops one short, so the last character is appended here unchanged.
-        stht = stht + Strings.Right(stin, 1)
         cod.Text = stht
         Shower()
 
@@ -337,10 +335,8 @@ l:
         txt.Text = cod.Text
     End Sub
 
-    Private Sub txt_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt.KeyPress
-        Dim ch As Char = e.KeyChar
-        Dim vdvdf As Double = Val(ch.ToString)
-        If vdvdf = Val(Keys.F1) Then
+    Private Sub txt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txt.KeyDown
+        If e.KeyCode = Keys.F1 Then
             frmabout.Show(Me)
         End If
     End Sub
