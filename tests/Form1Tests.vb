@@ -10,11 +10,12 @@ Imports Xunit
 Public Class Form1Tests
     Implements IDisposable
 
-    Shared ReadOnly home As String = IO.Path.Combine(IO.Path.GetTempPath(), "ChatSpeed2.Tests." & Process.GetCurrentProcess().Id)
+    Shared ReadOnly home As String = IO.Path.Combine(IO.Path.GetTempPath(), "ChatSpeed2.Tests")
 
     Shared Sub New()
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", IO.Path.Combine(home, "config"))
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", IO.Path.Combine(home, "data"))
+        If IO.Directory.Exists(home) Then IO.Directory.Delete(home, True)
         IO.Directory.CreateDirectory(home)
     End Sub
 
