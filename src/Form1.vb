@@ -18,36 +18,36 @@ l0:
         frmabout.Show(Me)
     End Sub
     ''' <summary>
-    ''' xx and yy hold where the title label was grabbed. dd stays True until MouseUp.
+    ''' grabX and grabY hold where the title label was grabbed. dragging stays True until MouseUp.
     ''' </summary>
-    Dim xx, yy As Single, dd As Boolean
+    Dim grabX, grabY As Single, dragging As Boolean
     Private Sub ToolStripLabel1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ToolStripLabel1.MouseDown
-        dd = True
-        xx = e.X
-        yy = e.Y
+        dragging = True
+        grabX = e.X
+        grabY = e.Y
     End Sub
 
     Private Sub ToolStripLabel1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripLabel1.MouseLeave
-        If dd Then
+        If dragging Then
             ' If the pointer leaves the label mid-drag, the form is placed from the absolute
             ' cursor position instead.
-            LEFT = MousePosition.X - xx
-            TOP = MousePosition.Y - yy
+            Left = MousePosition.X - grabX
+            Top = MousePosition.Y - grabY
         End If
     End Sub
 
     Private Sub ToolStripLabel1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ToolStripLabel1.MouseMove
-        If dd Then
+        If dragging Then
             ' Moving by the pointer's offset from the grab point keeps that point under the
             ' cursor.
-            LEFT = LEFT - (xx - e.X)
-            TOP = TOP - (yy - e.Y)
+            Left = Left - (grabX - e.X)
+            Top = Top - (grabY - e.Y)
         End If
 
     End Sub
 
     Private Sub ToolStripLabel1_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ToolStripLabel1.MouseUp
-        dd = False
+        dragging = False
     End Sub
 
     Private Sub Form1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
@@ -56,7 +56,7 @@ l0:
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Puts the bottom edge at the working area's bottom when that area starts at y 0.
-        TOP = Screen.PrimaryScreen.WorkingArea.Height - Me.Height
+        Top = Screen.PrimaryScreen.WorkingArea.Height - Me.Height
         Me.TopMost = My.Settings.OnTop
         Me.Opacity = My.Settings.Opacity
 
