@@ -127,21 +127,21 @@ l0:
     End Sub
     Private Sub ToolStripButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton9.Click
 
-        Dim sted As String = txt.Text.ToLower
-        Dim stin As String = ""
+        Dim lowerText As String = txt.Text.ToLower
+        Dim result As String = ""
         cod.Text = ""
         Dim I As Integer
-        For I = 1 To Len(sted)
+        For I = 1 To Len(lowerText)
             ' True only for odd positions, so "hello" becomes "HeLlO".
             If (I / 2) <> I \ 2 Then
-                stin = stin + UCase(Mid(sted, I, 1))
+                result = result + UCase(Mid(lowerText, I, 1))
             Else
-                stin = stin + Mid(sted, I, 1)
+                result = result + Mid(lowerText, I, 1)
             End If
         Next
-        cod.Text = stin
+        cod.Text = result
         Shower()
-        txt.Text = stin
+        txt.Text = result
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
@@ -158,41 +158,41 @@ l0:
     ''' becomes "AbcD EfgH".
     ''' </summary>
     Private Sub ToolStripButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton8.Click
-        Dim sted As String = txt.Text.ToLower
-        Dim stin As String
-        stin = UCase(Mid(txt.Text, 1, 1))
+        Dim lowerText As String = txt.Text.ToLower
+        Dim firstPass As String
+        firstPass = UCase(Mid(txt.Text, 1, 1))
         Dim I As Integer = 2
-        While I <= sted.Length
-            If IsSep(Mid(sted, I - 1, 1)) Then
-                stin = stin + UCase(Mid(sted, I, 1))
+        While I <= lowerText.Length
+            If IsSep(Mid(lowerText, I - 1, 1)) Then
+                firstPass = firstPass + UCase(Mid(lowerText, I, 1))
             Else
-                stin = stin + Mid(sted, I, 1)
+                firstPass = firstPass + Mid(lowerText, I, 1)
             End If
             I = I + 1
         End While
 
-        Dim stht As String = ""
+        Dim secondPass As String = ""
         Dim k As Integer = 1
-        While k <= sted.Length
-            If IsSep(Mid(sted, k + 1, 1)) Then
-                stht = stht + UCase(Mid(stin, k, 1))
+        While k <= lowerText.Length
+            If IsSep(Mid(lowerText, k + 1, 1)) Then
+                secondPass = secondPass + UCase(Mid(firstPass, k, 1))
             Else
-                stht = stht + Mid(stin, k, 1)
+                secondPass = secondPass + Mid(firstPass, k, 1)
             End If
             k = k + 1
         End While
-        cod.Text = stht
+        cod.Text = secondPass
         Shower()
 
-        txt.Text = stht
+        txt.Text = secondPass
     End Sub
 
     ''' <summary>
     ''' True when the character equals any entry in SEP.
     ''' </summary>
-    Function IsSep(ByVal TT As String) As Boolean
+    Function IsSep(ByVal character As String) As Boolean
         For j As Integer = 0 To UBound(SEP)
-            If TT = SEP(j) Then GoTo l
+            If character = SEP(j) Then GoTo l
         Next
         Return False
 l:
@@ -200,20 +200,20 @@ l:
     End Function
 
     Private Sub ToolStripButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton7.Click
-        Dim tt As String
-        tt = UCase(Mid(txt.Text, 1, 1))
+        Dim result As String
+        result = UCase(Mid(txt.Text, 1, 1))
         Dim i As Integer = 2
         While i <= txt.Text.Length
             If IsSep(Mid(txt.Text, i - 1, 1)) Then
-                tt = tt + UCase(Mid(txt.Text, i, 1))
+                result = result + UCase(Mid(txt.Text, i, 1))
             Else
-                tt = tt + LCase(Mid(txt.Text, i, 1))
+                result = result + LCase(Mid(txt.Text, i, 1))
             End If
             i = i + 1
         End While
-        cod.Text = tt
+        cod.Text = result
         Shower()
-        txt.Text = tt
+        txt.Text = result
     End Sub
 
     Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
@@ -226,12 +226,12 @@ l:
             FCLR = ColorTranslator.ToWin32(Color.Black)
             LCLR = ColorTranslator.ToWin32(Color.Blue)
         End Try
-        Dim hhtl As String
-        hhtl = ""
+        Dim html As String
+        html = ""
         For i As Integer = 1 To txt.Text.Length
-            hhtl = hhtl & "<font COLOR=""#" & ThisCLR(FCLR, LCLR, txt.Text.Length, i).ToLower & """>" & Mid(txt.Text, i, 1) & "</font>"
+            html = html & "<font COLOR=""#" & ThisCLR(FCLR, LCLR, txt.Text.Length, i).ToLower & """>" & Mid(txt.Text, i, 1) & "</font>"
         Next
-        cod.Text = hhtl
+        cod.Text = html
         Shower()
     End Sub
 
@@ -320,12 +320,12 @@ l:
 
     Private Sub ToolStripButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton12.Click
         frmstn.AisBOpen()
-        Dim vddf As AisB() = frmstn.MyAisB
+        Dim pairs As AisB() = frmstn.MyAisB
         cod.Text = txt.Text
-        For I As Integer = 0 To vddf.Length - 1
+        For I As Integer = 0 To pairs.Length - 1
             ' Matching ignores case and replaces every occurrence. Pairs run in array order, so
             ' later pairs also see the text produced by earlier ones.
-            cod.Text = Replace(cod.Text, vddf(I).A, vddf(I).B, 1, -1, CompareMethod.Text)
+            cod.Text = Replace(cod.Text, pairs(I).A, pairs(I).B, 1, -1, CompareMethod.Text)
         Next
         Shower()
     End Sub
