@@ -236,19 +236,17 @@ l:
     End Sub
 
     ''' <summary>
-    ''' Win32 colours keep red in the low byte. The value named R here is really blue, which is why
-    ''' the result is returned reversed. For example, 255 gives "255,0,0".
+    ''' Win32 colours keep red in the low byte and blue in the third, so 255 gives "255,0,0".
     ''' </summary>
     Public Function Win32toRGB(ByVal win32clr As String) As String
         Dim A As Double, R As Double, G As Double, B As Double
-        Dim cdc As Double
-        cdc = Val(win32clr)
-        R = Int(cdc / 65536)
-        A = cdc - R * 65536
+        Dim colorValue As Double
+        colorValue = Val(win32clr)
+        B = Int(colorValue / 65536)
+        A = colorValue - B * 65536
         G = Int(A / 256)
-        A = cdc - G * 256
-        B = ((cdc - R * 65536) - G * 256)
-        Return B.ToString & "," & G.ToString & "," & R.ToString
+        R = ((colorValue - B * 65536) - G * 256)
+        Return R.ToString & "," & G.ToString & "," & B.ToString
     End Function
     ''' <summary>
     ''' Expects at least three comma-separated parts, in red, green, blue order. Each part is padded
