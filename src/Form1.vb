@@ -277,31 +277,29 @@ l:
     ''' </summary>
     Public Function ThisCLR(ByVal FirstCLR As Double, ByVal LastCLR As Double, ByVal Much As Integer, ByVal Num As Integer) As String
         Dim R1, R2, G1, G2, B1, B2 As Integer
-        Dim FR, FG, FB As Single, c As Long
-        Dim A1, A2 As Long
-        c = Val(My.Settings.FirstColor)
-        A2 = Val(My.Settings.LastColor)
-        With Me
-            'R
-            A1 = (c And 255)
-            R1 = A1 And 255
-            'G
-            A1 = Int(c / 256)
-            G1 = A1 And 255
-            'B
-            A1 = Int(c / 65536)
-            B1 = A1 And 255
+        Dim FR, FG, FB As Single, firstValue As Long
+        Dim A1, lastValue As Long
+        firstValue = Val(My.Settings.FirstColor)
+        lastValue = Val(My.Settings.LastColor)
+        'R1
+        A1 = (firstValue And 255)
+        R1 = A1 And 255
+        'G1
+        A1 = Int(firstValue / 256)
+        G1 = A1 And 255
+        'B1
+        A1 = Int(firstValue / 65536)
+        B1 = A1 And 255
 
-            'R1
-            A1 = (A2 And 255)
-            R2 = A1 And 255
-            'G1
-            A1 = Int(A2 / 256)
-            G2 = A1 And 255
-            'B1
-            A1 = Int(A2 / 65536)
-            B2 = A1 And 255
-        End With
+        'R2
+        A1 = (lastValue And 255)
+        R2 = A1 And 255
+        'G2
+        A1 = Int(lastValue / 256)
+        G2 = A1 And 255
+        'B2
+        A1 = Int(lastValue / 65536)
+        B2 = A1 And 255
         FR = Math.Abs(R1 - R2) / Much
         FG = Math.Abs(G1 - G2) / Much
         FB = Math.Abs(B1 - B2) / Much
